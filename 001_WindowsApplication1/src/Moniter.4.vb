@@ -430,6 +430,10 @@ Partial Public Class Moniter
             Y1L(XL_Pos) = Y1Lx
             Y2L(XL_Pos) = Y2Lx
             Y3L(XL_Pos) = Y3Lx
+            ' The sums start again for the next averaged point.
+            Y1Lx = 0
+            Y2Lx = 0
+            Y3Lx = 0
             ' Auto save runs only at the wrap, once the 600 averaged slots are full.
             If XL_Pos = 600 Then
                 XL_Pos = 0

@@ -48,7 +48,8 @@ Partial Public Class Moniter
         '受信データの処理
         Dim rcvMsg As String = System.Text.Encoding.UTF8.GetString(rcvBuffer)
 
-        txt_READ.Text = rcvMsg
+        ' The text box is set on its own thread: a set from this one can break its drawing.
+        txt_READ.BeginInvoke(New MethodInvoker(Sub() txt_READ.Text = rcvMsg))
         Read_Data = rcvMsg
 
         '再び非同期受信を開始

@@ -206,11 +206,19 @@ Public Class Moniter
         Do While I < 1
 
             Try
-
+                If Not SerialPort.IsOpen Then
+                    SerialPort.PortName = txt_COM_NA.Text
+                    SerialPort.Open()
+                End If
+                ' Character 1 is skipped; after "DT" at characters 2-3 the data start at 4.
+                ID = SerialPort.ReadLine()
+                For N As Integer = 1 To 5
+                    RX_Buf(N) = Mid(ID, IIf(Mid(ID, 2, 2) = "DT", 3, 1) + N, 1)
+                Next
             Catch ex As Exception
 
                 MsgBox(ex.Message)
-                ID = 1
+                I = 1
 
             End Try
             Application.DoEvents()
@@ -426,6 +434,10 @@ Public Class Moniter
             Y1L(XL_Pos) = Y1Lx
             Y2L(XL_Pos) = Y2Lx
             Y3L(XL_Pos) = Y3Lx
+            ' The sums start again for the next averaged point.
+            Y1Lx = 0
+            Y2Lx = 0
+            Y3Lx = 0
 
             ''' 保存
             If XL_Pos = 600 Then

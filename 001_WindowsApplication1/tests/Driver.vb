@@ -1,0 +1,148 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the monitor's form as a person would: pumps its messages, waits for what it shows,
+''' answers the boxes and dialogs that it opens, and works the controller's stand-in in stubs/.
+''' </summary>
+Public Module Driver
+
+    Public ReadOnly AppFolder As String = Path.GetDirectoryName(GetType(Moniter).Assembly.Location)
+    Public ReadOnly Controller As String = Path.GetFullPath(Path.Combine(AppFolder, "..", "..", "..", "..", "..", "stubs", "controller.sh"))
+    Public ReadOnly DefaultRanges As String = """X"",""Y1"",""Y2"",""Y3""" & vbCrLf & """100"",""50"",""10"",""100""" & vbCrLf & """600"",""300"",""40"",""500""" & vbCrLf
+
+    Public Sub Pump(milliseconds As Integer)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop While Now < until
+    End Sub
+
+    Public Function WaitFor(condition As Func(Of Boolean), Optional milliseconds As Integer = 5000) As Boolean
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do Until condition()
+            If Now > until Then Return False
+            Pump(10)
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>Writes a settings file beside the program, as the program writes it.</summary>
+    Public Sub WriteSetting(name As String, text As String)
+        File.WriteAllText(Path.Combine(AppFolder, name), text)
+    End Sub
+
+    ''' <summary>Shows a new monitor window, as the program's start does, and activates it.</summary>
+    Public Function Start() As Moniter
+        Dim form As New Moniter()
+        form.Show()
+        form.Activate()
+        Pump(300)
+        Return form
+    End Function
+
+    ''' <summary>Raises a handler of the form, such as a timer's tick, where the host would.</summary>
+    Public Sub Raise(form As Form, handler As String, Optional e As EventArgs = Nothing)
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, {form, e})
+    End Sub
+
+    ''' <summary>
+    ''' Runs answer on each modal box or dialog that opens while action runs, and returns their
+    ''' captions.
+    ''' </summary>
+    Public Function Answering(action As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
+        Dim answered As New HashSet(Of Form)
+        Dim captions As New List(Of String)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If open.Modal AndAlso answered.Add(open) Then
+                        captions.Add(open.Text)
+                        If answer Is Nothing Then open.Close() Else answer(open)
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Return captions
+    End Function
+
+    ''' <summary>Answers a file dialog with a full path and its Save or Open button.</summary>
+    Public Function Choosing(fileName As String) As Action(Of Form)
+        Return Sub(dialog)
+                   Dim controls = All(dialog)
+                   controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                   controls.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+               End Sub
+    End Function
+
+    Private Function All(parent As Control) As List(Of Control)
+        Dim found As New List(Of Control)
+        For Each child As Control In parent.Controls
+            found.Add(child)
+            found.AddRange(All(child))
+        Next
+        Return found
+    End Function
+
+    ''' <summary>Has the controller's stand-in send each frame as one UDP datagram.</summary>
+    Public Sub SendUdp(port As Integer, ParamArray frames As String())
+        Dim args = String.Join(" ", frames.Select(Function(f) "'" & f & "'"))
+        Dim standIn = Process.Start("bash", "'" & Controller & "' udp " & port & " " & args)
+        WaitFor(Function() standIn.HasExited)
+    End Sub
+
+    ''' <summary>
+    ''' The controller's stand-in on a pseudo serial line whose monitor end is linked at Link.
+    ''' </summary>
+    Public Class SerialLine
+        Implements IDisposable
+
+        Public ReadOnly Link As String
+        Private ReadOnly standIn As Process
+        Private ReadOnly written As New Text.StringBuilder
+
+        Public Sub New(link As String)
+            Me.Link = link
+            standIn = Process.Start(New ProcessStartInfo("bash", "'" & Controller & "' serial " & link) With {
+                .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+            AddHandler standIn.OutputDataReceived,
+                Sub(s, e)
+                    SyncLock written
+                        written.AppendLine(e.Data)
+                    End SyncLock
+                End Sub
+            standIn.BeginOutputReadLine()
+            Dim until As Date = Now.AddSeconds(5)
+            Do Until File.Exists(link) OrElse Now > until
+                Threading.Thread.Sleep(20)
+            Loop
+        End Sub
+
+        ''' <summary>What the monitor has written on the line.</summary>
+        Public ReadOnly Property Output As String
+            Get
+                SyncLock written
+                    Return written.ToString()
+                End SyncLock
+            End Get
+        End Property
+
+        Public Sub Send(frame As String)
+            standIn.StandardInput.Write(frame & vbLf)
+            standIn.StandardInput.Flush()
+        End Sub
+
+        ''' <summary>Takes the line away, as when the device is unplugged.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If Not standIn.HasExited Then standIn.Kill()
+            standIn.WaitForExit()
+        End Sub
+    End Class
+
+End Module
