@@ -129,11 +129,13 @@ Partial Public Class Moniter
     ''' redraws the frame and re-enables Timer2 each time.
     ''' </summary>
     Private Sub Main_Prog()
-        ' While reading is in progress the title shows KISYU_READ instead of the configured model.
+        ' While reading is in progress the title shows KISYU_READ instead of the configured model,
+        ' and the plot keeps the file's title.
         If READ_FRAG = "読込中" Then
             Me.Text = "SKY-Moniter Ver2.1 CopyRight T.Kato 2014/12/02　表示機種【" & KISYU_READ & "】"   '表示文字の定義
         Else
             Me.Text = "SKY-Moniter Ver2.1 CopyRight T.Kato 2014/12/02　表示機種【" & KISYU & "】"   '表示文字の定義
+            VIEW_TITL = "【リアルタイムでデータを表示中】　"
         End If
 
 
@@ -187,7 +189,6 @@ Partial Public Class Moniter
         ToolStrip1.Left = 0
 
 
-        VIEW_TITL = "【リアルタイムでデータを表示中】　"
         WAKU()
 
         'フォームを再描画

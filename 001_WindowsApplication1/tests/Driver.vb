@@ -57,7 +57,7 @@ Public Module Driver
         AddHandler timer.Tick,
             Sub()
                 For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If open.Modal AndAlso answered.Add(open) Then
+                    If open.Modal AndAlso open.Visible AndAlso answered.Add(open) Then
                         captions.Add(open.Text)
                         If answer Is Nothing Then open.Close() Else answer(open)
                     End If
@@ -72,12 +72,21 @@ Public Module Driver
         Return captions
     End Function
 
-    ''' <summary>Answers a file dialog with a full path and its Save or Open button.</summary>
+    ''' <summary>
+    ''' Answers a file dialog with a full path and its Save or Open button, and closes a message
+    ''' box.
+    ''' </summary>
     Public Function Choosing(fileName As String) As Action(Of Form)
         Return Sub(dialog)
                    Dim controls = All(dialog)
-                   controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                   controls.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                   Dim name = controls.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                   If name Is Nothing Then
+                       dialog.Close()
+                       Return
+                   End If
+                   name.Text = fileName
+                   ' The click may open a box of its own, so it runs after this answer returns.
+                   dialog.BeginInvoke(New MethodInvoker(AddressOf controls.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick))
                End Sub
     End Function
 
@@ -140,7 +149,7 @@ Public Module Driver
 
         ''' <summary>Takes the line away, as when the device is unplugged.</summary>
         Public Sub Dispose() Implements IDisposable.Dispose
-            If Not standIn.HasExited Then standIn.Kill()
+            If Not standIn.HasExited Then Process.Start("kill", CStr(standIn.Id)).WaitForExit()
             standIn.WaitForExit()
         End Sub
     End Class
