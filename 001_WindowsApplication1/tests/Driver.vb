@@ -99,6 +99,31 @@ Public Module Driver
         Return found
     End Function
 
+    ''' <summary>
+    ''' Ticks the measuring timer through the wrap of the averaged points, once with auto save off
+    ''' and once on: only the second writes DATA\L&lt;time&gt;.csv, its header rows and 600 samples.
+    ''' </summary>
+    Public Sub WrapSavesOnlyWithAutoSave(form As Moniter, headerRows As Integer)
+        Dim folder = Path.Combine(AppFolder, "DATA")
+        Directory.CreateDirectory(folder)
+        Dim before = Directory.GetFiles(folder, "L*.csv").Length
+        XL_Pos = 599 : XL_Counter = 9
+        Raise(form, "Timer1_Tick")
+        Assert.Equal(0, XL_Pos)
+        Assert.Equal(before, Directory.GetFiles(folder, "L*.csv").Length)
+
+        form.自動保存ToolStripMenuItem.PerformClick()
+        Assert.Equal("【自動保存動作中】　", VIEW_AUTO)
+        XL_Pos = 599 : XL_Counter = 9
+        Raise(form, "Timer1_Tick")
+        Dim files = Directory.GetFiles(folder, "L*.csv")
+        Assert.Equal(before + 1, files.Length)
+        Assert.Matches("L\d{14}\.csv$", files.Max())
+        Assert.Equal(headerRows + 600, File.ReadAllLines(files.Max()).Length)
+        form.自動保存ToolStripMenuItem.PerformClick()
+        Assert.Null(VIEW_AUTO)
+    End Sub
+
     ''' <summary>Has the controller's stand-in send each frame as one UDP datagram.</summary>
     Public Sub SendUdp(port As Integer, ParamArray frames As String())
         Dim args = String.Join(" ", frames.Select(Function(f) "'" & f & "'"))

@@ -50,24 +50,7 @@ Public Class JobTests
             Assert.Equal(2, XL_Pos)
             Assert.Equal({100.0F, 200.0F}, {Y1L(1), Y1L(2)})
 
-            Dim saved = Function() Directory.GetFiles(Path.Combine(AppFolder, "DATA"), "L*.csv").Length
-            Directory.CreateDirectory(Path.Combine(AppFolder, "DATA"))
-            Dim before = saved()
-            XL_Pos = 599 : XL_Counter = 9
-            Raise(form, "Timer1_Tick")
-            Assert.Equal(0, XL_Pos)
-            Assert.Equal(before, saved())
-
-            form.自動保存ToolStripMenuItem.PerformClick()
-            Assert.Equal("【自動保存動作中】　", VIEW_AUTO)
-            XL_Pos = 599 : XL_Counter = 9
-            Raise(form, "Timer1_Tick")
-            Assert.Equal(before + 1, saved())
-            Dim newest = Directory.GetFiles(Path.Combine(AppFolder, "DATA"), "L*.csv").Max()
-            Assert.Matches("L\d{14}\.csv$", newest)
-            Assert.Equal(7 + 600, File.ReadAllLines(newest).Length)
-            form.自動保存ToolStripMenuItem.PerformClick()
-            Assert.Null(VIEW_AUTO)
+            WrapSavesOnlyWithAutoSave(form, 7)
         End Using
     End Sub
 
