@@ -41,9 +41,22 @@ Public Module Driver
         Return form
     End Function
 
+    ''' <summary>Waits without pumping messages, for a thread that does not own the form.</summary>
+    Public Sub Until(condition As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(5)
+        Do Until condition() OrElse Now > until
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>A file in the temporary folder, for the save and open dialogs.</summary>
+    Public Function Temp(name As String) As String
+        Return Path.Combine(Path.GetTempPath(), name)
+    End Function
+
     ''' <summary>Raises a handler of the form, such as a timer's tick, where the host would.</summary>
-    Public Sub Raise(form As Form, handler As String, Optional e As EventArgs = Nothing)
-        form.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, {form, e})
+    Public Sub Raise(form As Form, handler As String)
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, {form, Nothing})
     End Sub
 
     ''' <summary>
@@ -152,10 +165,7 @@ Public Module Driver
                     End SyncLock
                 End Sub
             standIn.BeginOutputReadLine()
-            Dim until As Date = Now.AddSeconds(5)
-            Do Until File.Exists(link) OrElse Now > until
-                Threading.Thread.Sleep(20)
-            Loop
+            Until(Function() File.Exists(link))
         End Sub
 
         ''' <summary>What the monitor has written on the line.</summary>

@@ -1,9 +1,5 @@
 Public Class JobTests
 
-    Private Shared Function Temp(name As String) As String
-        Return Path.Combine(Path.GetTempPath(), name)
-    End Function
-
     <Fact>
     Public Sub MeasuringStoresOneSampleATickWithItsTime()
         Using form = StartSky("SKY-GB501")

@@ -30,13 +30,6 @@ Public Class ReceiveTests
         End Using
     End Sub
 
-    Private Shared Sub Until(condition As Func(Of Boolean))
-        Dim until As Date = Now.AddSeconds(5)
-        Do Until condition() OrElse Now > until
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub PortListShowsTheLineAndPickingItFillsTheName()
         Using line As New SerialLine("/dev/ttyUSB74"), form = StartGb()
