@@ -142,6 +142,7 @@ Partial Public Class Moniter
         '幅と高さ
         If Me.Width < 950 Then Me.Width = 950
         If Me.Height < 600 Then Me.Height = 600
+        ToolStripContainer1.Size = Me.ClientSize
 
         '２次元グラフの書き込み
         pic_Y.Height = Me.Height - 250 'フォームの高さで

@@ -10,6 +10,12 @@ Public Class StartTests
             Assert.EndsWith("表示機種【SKY-GB302】", form.Text)
             Assert.Equal({"25", "5", "50", "200", "20", "250"}, {form.txt_Y10.Text, form.txt_Y20.Text, form.txt_Y30.Text, form.txt_Y11.Text, form.txt_Y21.Text, form.txt_Y31.Text})
             Assert.Equal({100, 600, 25, 200, 5, 20, 50, 250}, Renge_X.Concat(Renge_Y1).Concat(Renge_Y2).Concat(Renge_Y3).ToArray())
+            ' The readouts and buttons are laid out from the form's size, inside the content area.
+            form.Size = New Drawing.Size(1100, 800)
+            Pump(300)
+            Assert.Equal(form.ClientSize, form.ToolStripContainer1.Size)
+            Dim content = form.ToolStripContainer1.ContentPanel.ClientRectangle
+            Assert.All({form.GroupBox_IN, form.GroupBox_OUT, form.GroupBox_RS, form.but_QUIT}, Sub(box) Assert.True(content.Contains(box.Bounds), box.Name))
         End Using
     End Sub
 
