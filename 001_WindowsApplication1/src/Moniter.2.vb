@@ -73,8 +73,8 @@ Partial Public Class Moniter
         ' and index 0 never reaches the file.
         For count As Integer = 1 To 600
 
-            If (XD(count) = Nothing) Then
-                XD(count) = "hh:mm:ss"
+            If (XDL(count) = Nothing) Then
+                XDL(count) = "hh:mm:ss"
             End If
 
 

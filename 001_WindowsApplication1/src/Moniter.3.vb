@@ -454,6 +454,13 @@ Partial Public Class Moniter
     End Sub
 
     Private Sub Button_RENZI_SAVE_Click(sender As Object, e As System.EventArgs) Handles Button_RENZI_SAVE.Click
+        ' A cleared box gives a range of 0, which the plot divides by and the scale steps by, so the
+        ' ranges are kept until every box holds one.
+        If CInt(Val(txt_Y10.Text)) = 0 Or CInt(Val(txt_Y11.Text)) = 0 Or CInt(Val(txt_Y20.Text)) = 0 Or _
+           CInt(Val(txt_Y21.Text)) = 0 Or CInt(Val(txt_Y30.Text)) = 0 Or CInt(Val(txt_Y31.Text)) = 0 Then
+            MsgBox("レンジに 0 は設定できません")
+            Exit Sub
+        End If
         ' The left-axis X value differs from the 100 set at load.
         Renge_X(0) = 60 '縦軸（０は左、１は右　方式）
         Renge_X(1) = 600 '縦軸（０は左、１は右　方式）
@@ -466,6 +473,13 @@ Partial Public Class Moniter
         GroupBox_RENZI.Visible = False
 
         UDP_WRITE()
+        ' The ranges are written to RENGE.CSV in the layout form_moniter_Load reads.
+        FILE_NAME = APP_PATH & "\RENGE.CSV"
+        FileOpen(1, FILE_NAME, OpenMode.Output)
+        WriteLine(1, "X", "Y1", "Y2", "Y3")
+        WriteLine(1, CStr(Renge_X(0)), txt_Y10.Text, txt_Y20.Text, txt_Y30.Text)
+        WriteLine(1, CStr(Renge_X(1)), txt_Y11.Text, txt_Y21.Text, txt_Y31.Text)
+        FileClose(1)
         '書込みデータの初期化
         Test_Pos = 0 '表示プログレス
         ' Resets the trace so it restarts empty under the new scale.
@@ -478,7 +492,7 @@ Partial Public Class Moniter
     End Sub
 
     Private Sub pic_VIEW_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles pic_VIEW.Paint
-        ' The font is created again on every paint.
+        ' The font is created again on every paint and disposed at its end.
         Dim fnt_H24B As New System.Drawing.Font("ＭＳ ゴシック", 10)
         '２次元
         Dim Pos_DOT As Integer
@@ -496,30 +510,31 @@ Partial Public Class Moniter
         ' index X_Pos, so they must hold at least X_Pos + 1 entries.
         For Pos_DOT = 2 To X_Pos
 
-            ' Both ends use the same X, so each segment starts one pixel left of it. Renge_X(1)
-            ' samples span the width minus 20 px: at width 820 and Renge_X(1) 600, sample 300 sits
-            ' at 800*300/600 = 400.
-            Pos_X1 = CInt((pic_VIEW.Width - 20) * (Pos_DOT) / (Renge_X(1)))
+            ' Each segment joins the previous sample's X to this one's. Renge_X(1) samples span the
+            ' width minus 20 px: at width 820 and Renge_X(1) 600, sample 300 sits at
+            ' 800*300/600 = 400.
+            Pos_X1 = CInt((pic_VIEW.Width - 20) * (Pos_DOT - 1) / (Renge_X(1)))
             Pos_X2 = CInt((pic_VIEW.Width - 20) * (Pos_DOT) / (Renge_X(1)))
 
             ' X軸は変えず、左シフト
             Pos_Y1 = CInt(VIEW_H - (VIEW_H * (Y1(Pos_DOT - 1)) / Renge_Y1(1)))
             Pos_Y2 = CInt(VIEW_H - (VIEW_H * (Y1(Pos_DOT)) / Renge_Y1(1)))
-            e.Graphics.DrawLine(Pens.Aqua, Pos_X1 - 1, Pos_Y1, Pos_X2, Pos_Y2)
+            e.Graphics.DrawLine(Pens.Aqua, Pos_X1, Pos_Y1, Pos_X2, Pos_Y2)
 
             Pos_Y1 = CInt(VIEW_H - (VIEW_H * (Y2(Pos_DOT - 1)) / Renge_Y2(1)))
             Pos_Y2 = CInt(VIEW_H - (VIEW_H * (Y2(Pos_DOT)) / Renge_Y2(1)))
-            e.Graphics.DrawLine(Pens.Red, Pos_X1 - 1, Pos_Y1, Pos_X2, Pos_Y2)
+            e.Graphics.DrawLine(Pens.Red, Pos_X1, Pos_Y1, Pos_X2, Pos_Y2)
 
             Pos_Y1 = CInt(VIEW_H - (VIEW_H * (Y3(Pos_DOT - 1)) / Renge_Y3(1)))
             Pos_Y2 = CInt(VIEW_H - (VIEW_H * (Y3(Pos_DOT)) / Renge_Y3(1)))
-            e.Graphics.DrawLine(Pens.White, Pos_X1 - 1, Pos_Y1, Pos_X2, Pos_Y2)
+            e.Graphics.DrawLine(Pens.White, Pos_X1, Pos_Y1, Pos_X2, Pos_Y2)
 
 
 
         Next
         ' The title line is drawn after the traces, so it stays on top of them.
         e.Graphics.DrawString(VIEW_TITL & VIEW_AUTO & VIEW_DEMO, fnt_H24B, Brushes.White, 20, 7)
+        fnt_H24B.Dispose()
 
     End Sub
 End Class

@@ -31,6 +31,7 @@ Partial Public Class Moniter
             e.Graphics.DrawString(X1, F1, Brushes.White, XP - 14, 7)
             e.Graphics.DrawLine(Pens.White, XP, 0, XP, 5)
         Next i
+        F1.Dispose()
 
     End Sub
 
@@ -41,7 +42,9 @@ Partial Public Class Moniter
         Dim gra1 As Graphics
         Dim Ay As Single
 
-        ' A new bitmap is made on each call, so earlier scales do not show through.
+        ' A new bitmap is made on each call, so earlier scales do not show through; the old one is
+        ' released.
+        If pic_Y.Image IsNot Nothing Then pic_Y.Image.Dispose()
         pic_Y.Image = New Bitmap(pic_Y.Width, pic_Y.Height)
         gra1 = Graphics.FromImage(pic_Y.Image)
         gra1.DrawLine(Pens.Black, 0, 0, pic_Y.Width, 0)
@@ -79,6 +82,9 @@ Partial Public Class Moniter
             gra1.DrawString(CStr(B), F1, Brushes.White, 105, Ay - 5)
             gra1.DrawLine(Pens.White, 130, Ay, 135, Ay)
         Next B
+        gra1.Dispose()
+        F1.Dispose()
+        F2.Dispose()
 
     End Sub
 
@@ -241,11 +247,12 @@ Partial Public Class Moniter
             WriteLine(1, "(W)")
             ' Slot 0 is never saved; only 1..600 are written, to match the loader.
             For i As Integer = 1 To 600
-                If XD(i) = Nothing Then
-                    ' Empty slots are written as "hh:mm:ss", and this also changes XD in memory.
-                    XD(i) = "hh:mm:ss"
+                StrMsg = XD(i)
+                If StrMsg = Nothing Then
+                    ' Empty slots are written as "hh:mm:ss"; XD in memory stays empty.
+                    StrMsg = "hh:mm:ss"
                 End If
-                Write(1, XD(i))
+                Write(1, StrMsg)
                 Write(1, Y1(i))
                 Write(1, Y2(i))
                 WriteLine(1, Y3(i))
@@ -515,8 +522,9 @@ Partial Public Class Moniter
             SerialPort1.Open()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
-        ' These steps run whether or not Open succeeded, because they follow the Try block.
+        ' These steps run only once Open has succeeded.
         Timer2.Enabled = True
         but_OPEN.Text = "接続中"
         but_auto.Text = "測定中"

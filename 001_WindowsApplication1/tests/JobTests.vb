@@ -67,7 +67,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub RangeBoxAppliesTheValuesAndWritesTheSettings()
+    Public Sub RangeBoxAppliesTheValuesAndTheNextStartReadsThemBack()
         Using form = StartSky("SKY-GB501")
             form.枠レンジ設定ToolStripMenuItem2.PerformClick()
             Assert.True(form.GroupBox_RENZI.Visible)
@@ -80,6 +80,21 @@ Public Class JobTests
             Assert.Equal({60, 600, 20, 200, 5, 30, 50, 400}, Renge_X.Concat(Renge_Y1).Concat(Renge_Y2).Concat(Renge_Y3).ToArray())
             Assert.Equal(0, X_Pos)
             Assert.Equal(String.Format("""COM1"",""127.0.0.1"",""{0}"",""UDP/IP"",""SKY-GB501""", Port), File.ReadAllLines(Path.Combine(AppFolder, "Com_init.CSV"))(0))
+        End Using
+        Using form = StartSky("SKY-GB501", File.ReadAllText(Path.Combine(AppFolder, "RENGE.CSV")))
+            Assert.Equal({100, 600, 20, 200, 5, 30, 50, 400}, Renge_X.Concat(Renge_Y1).Concat(Renge_Y2).Concat(Renge_Y3).ToArray())
+            Assert.Equal("400", form.txt_Y31.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RangeBoxRefusesAClearedBoxAndKeepsTheRanges()
+        Using form = StartSky("SKY-GB501")
+            form.枠レンジ設定ToolStripMenuItem2.PerformClick()
+            form.txt_Y11.Text = ""
+            Assert.Single(Answering(Sub() form.Button_RENZI_SAVE.PerformClick()))
+            Assert.Equal(300, Renge_Y1(1))
+            Assert.True(form.GroupBox_RENZI.Visible)
         End Using
     End Sub
 

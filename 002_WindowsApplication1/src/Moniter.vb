@@ -27,7 +27,7 @@ Public Class Moniter
     Private Sub Main_Prog()
 
         ''' リアルタイムの表示指定
-        VIEW_TITL = "【リアルタイムでデータを表示中】　"
+        If Timer1.Enabled Then VIEW_TITL = "【リアルタイムでデータを表示中】　"
 
         ''' 枠書き出し
         WAKU()
@@ -187,8 +187,8 @@ Public Class Moniter
     End Sub
 
     Private Sub form_GB500W_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        ' Activated fires every time the window regains focus, so the axis bitmap is rebuilt and
-        ' the banner reset to live each time.
+        ' Activated fires every time the window regains focus, so the axis bitmap is rebuilt and,
+        ' while measuring, the banner reset to live each time.
         Main_Prog()
 
     End Sub
@@ -284,6 +284,14 @@ Public Class Moniter
 
     '' 枠レンジ値設定
     Private Sub Button_RENZI_SAVE_Click(sender As Object, e As EventArgs) Handles Button_RENZI_SAVE.Click
+
+        ' A cleared box gives a range of 0, which the plot divides by and the scale steps by, so
+        ' neither the ranges nor RENGE.CSV change until every box holds one.
+        If CInt(Val(txt_Y10.Text)) = 0 Or CInt(Val(txt_Y11.Text)) = 0 Or CInt(Val(txt_Y20.Text)) = 0 Or _
+           CInt(Val(txt_Y21.Text)) = 0 Or CInt(Val(txt_Y30.Text)) = 0 Or CInt(Val(txt_Y31.Text)) = 0 Then
+            MsgBox("レンジに 0 は設定できません")
+            Exit Sub
+        End If
 
         ' This 60 is written to RENGE.CSV, but startup replaces it with 100.
         R_X(0) = 60
@@ -460,6 +468,7 @@ Public Class Moniter
         Dim I As Integer
         Dim Y As Integer
         Dim X_Pt As Integer
+        Dim X_Pt1 As Integer
         Dim Y_Pt1 As Integer
         Dim Y_Pt2 As Integer
 
@@ -476,6 +485,7 @@ Public Class Moniter
             ' 20 px are kept free at the right. For example, width 564, I = 300, R_X(1) = 600
             ' gives 544*300/600 = 272.
             X_Pt = (pic_VIEW.Width - 20) * I / R_X(1)   ''' あらかじめ固定幅を引いておく
+            X_Pt1 = (pic_VIEW.Width - 20) * (I - 1) / R_X(1)
 
             '''''"""" グラフY1軸
             Y_Pt1 = Y - (Y * Y1(I - 1) / R_Y1(1))       ''' X軸の位置に対し、比例表示で y1軸を表示（1/3位置）
@@ -483,26 +493,27 @@ Public Class Moniter
             ' the maximum land above the visible area.
             Y_Pt2 = Y - (Y * Y1(I) / R_Y1(1))           ''' 一つ前に対し、比例表示 y1軸で表示（1/3位置）
 
-            ' Each segment starts one pixel left of X_Pt rather than at the previous sample's x.
-            e.Graphics.DrawLine(Pens.Aqua, X_Pt - 1, Y_Pt1, X_Pt, Y_Pt2) ''' Y1-1からY1へグラフ線を結ぶ
+            ' Each segment starts at the previous sample's x.
+            e.Graphics.DrawLine(Pens.Aqua, X_Pt1, Y_Pt1, X_Pt, Y_Pt2) ''' Y1-1からY1へグラフ線を結ぶ
 
             '''''"""" グラフY2軸
             Y_Pt1 = Y - (Y * Y2(I - 1) / R_Y2(1))       ''' X軸の位置に対し、比例表示で y2軸を表示（2/3位置）
             Y_Pt2 = Y - (Y * Y2(I) / R_Y2(1))           ''' 一つ前に対し、比例表示 y2軸で表示（2/3位置）
 
-            e.Graphics.DrawLine(Pens.Red, X_Pt - 1, Y_Pt1, X_Pt, Y_Pt2)   ''' Y2-1からY2へグラフ線を結ぶ
+            e.Graphics.DrawLine(Pens.Red, X_Pt1, Y_Pt1, X_Pt, Y_Pt2)   ''' Y2-1からY2へグラフ線を結ぶ
 
             '''''"""" グラフY3軸
             Y_Pt1 = Y - (Y * Y3(I - 1) / R_Y3(1))
             Y_Pt2 = Y - (Y * Y3(I) / R_Y3(1))
 
-            e.Graphics.DrawLine(Pens.White, X_Pt - 1, Y_Pt1, X_Pt, Y_Pt2) ''' Y3-1からY3へグラフ線を結ぶ
+            e.Graphics.DrawLine(Pens.White, X_Pt1, Y_Pt1, X_Pt, Y_Pt2) ''' Y3-1からY3へグラフ線を結ぶ
 
         Next
 
 
         e.Graphics.DrawString(VIEW_TITL & VIEW_AUTO & VIEW_DEMO, _
           FONT, Brushes.White, 20, 7)
+        FONT.Dispose()
 
 
     End Sub
@@ -548,6 +559,7 @@ Public Class Moniter
             e.Graphics.DrawLine(Pens.White, X_Pt, 0, X_Pt, 5)                 ''' 位置目盛り
 
         Next
+        FONT.Dispose()
 
     End Sub
 
@@ -557,6 +569,7 @@ Public Class Moniter
         ' at 45-90 and Y3 at 90-134.
         Dim FONT As New Font("ＭＳ ゴシック", 7)    ''フォント選択
 
+        If pic_Y.Image IsNot Nothing Then pic_Y.Image.Dispose() ''' 前の枠を解放
         pic_Y.Image = New Bitmap(pic_Y.Width, pic_Y.Height)
         Dim g As Graphics = Graphics.FromImage(pic_Y.Image)
         Dim y As Single
@@ -611,6 +624,8 @@ Public Class Moniter
             g.DrawString(CStr(x), FONT, Brushes.White, 110, y - 5)   ''5を引くことで中央画面に配置
             g.DrawLine(Pens.White, 130, y, 135, y)                 ''位置目盛り
         Next
+        g.Dispose()
+        FONT.Dispose()
 
 
     End Sub
@@ -838,12 +853,12 @@ Public Class Moniter
 
             ''' データの保存
             For I = 1 To 600
-                ' The placeholder is written into XD itself, so after saving those slots also
-                ' count as filled on the time axis.
-                If XD(I) = Nothing Then
-                    XD(I) = "hh:mm:ss"
+                ' Empty slots are written as "hh:mm:ss"; XD in memory stays empty.
+                y = XD(I)
+                If y = Nothing Then
+                    y = "hh:mm:ss"
                 End If
-                Write(1, XD(I))
+                Write(1, y)
                 Write(1, Y1(I))
                 Write(1, Y2(I))
                 WriteLine(1, Y3(I))
@@ -914,8 +929,8 @@ Public Class Moniter
 
         ''' データの保存
         For I = 1 To 600
-            If XD(I) = Nothing Then
-                XD(I) = "hh:mm:ss"
+            If XDL(I) = Nothing Then
+                XDL(I) = "hh:mm:ss"
             End If
             ' Writes the averaged buffers, not the live ones.
             Write(1, XDL(I))

@@ -87,6 +87,18 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub RangeBoxRefusesAClearedBoxAndKeepsTheRanges()
+        Using form = StartGb()
+            form.枠レンジ設定ToolStripMenuItem2.PerformClick()
+            form.txt_Y11.Text = ""
+            Assert.Single(Answering(Sub() form.Button_RENZI_SAVE.PerformClick()))
+            Assert.Equal(300, R_Y1(1))
+            Assert.Equal(DefaultRanges, File.ReadAllText(Path.Combine(AppFolder, "RENGE.CSV")))
+            Assert.True(form.GroupBox_RENZI.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SavedFileOpensBackWithItsTitleRangesAndSamples()
         Dim file = Temp("gb-save.csv")
         IO.File.Delete(file)
