@@ -500,14 +500,14 @@ Partial Public Class Moniter
         End Select
     End Sub
 
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_COM.SelectedIndexChanged
+    Private Sub List_COM_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_COM.SelectedIndexChanged
         txt_COM_NA.Text = List_COM.Text
         ' The list is emptied on pick, so it must be refilled before the box is shown again.
         List_COM.Items.Clear()
         GroupBox_ComList.Visible = False
     End Sub
 
-    Private Sub but_ComList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles but_LIST_QUIT.Click
+    Private Sub but_LIST_QUIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles but_LIST_QUIT.Click
         List_COM.Items.Clear()
         GroupBox_ComList.Visible = False
     End Sub
