@@ -20,7 +20,6 @@ Partial Public Class Moniter
         Dim toStr As String
 
 
-        Dim dt As DateTime = DateTime.Now
         Dim nowtime As String = Now.ToString("yyyyMMddHHmmss")
 
         ' The file is named L plus a 14-digit timestamp under the DATA folder, which must already

@@ -80,17 +80,17 @@ Partial Public Class Moniter
             Input(1, Me.txt_Y30.Text)
             ' The X range is fixed in code and is never read from the file.
             Renge_X(0) = 100
-            Renge_Y1(0) = CInt(Val(txt_Y10.Text))
-            Renge_Y2(0) = CInt(Val(txt_Y20.Text))
-            Renge_Y3(0) = CInt(Val(txt_Y30.Text))
+            Renge_Y1(0) = Val(txt_Y10.Text)
+            Renge_Y2(0) = Val(txt_Y20.Text)
+            Renge_Y3(0) = Val(txt_Y30.Text)
             Input(1, buf) '"右縦軸"
             Input(1, Me.txt_Y11.Text)
             Input(1, Me.txt_Y21.Text)
             Input(1, Me.txt_Y31.Text)
             Renge_X(1) = 600
-            Renge_Y1(1) = CInt(Val(txt_Y11.Text))
-            Renge_Y2(1) = CInt(Val(txt_Y21.Text))
-            Renge_Y3(1) = CInt(Val(txt_Y31.Text))
+            Renge_Y1(1) = Val(txt_Y11.Text)
+            Renge_Y2(1) = Val(txt_Y21.Text)
+            Renge_Y3(1) = Val(txt_Y31.Text)
         Catch ex As Exception
             ' On any read or parse failure, every range falls back to the defaults below,
             ' including ones already read.
@@ -224,18 +224,12 @@ Partial Public Class Moniter
 
 
     Private Sub Read_View_GB501()
-        Dim buf_P As String
-        Dim buf_S As String
-        Dim buf_O As String
-        Dim buf_G As String
-
         ' RX_Buf(1) is the record type, RX_Buf(2) the field, and RX_Buf(3) on are single digit
         ' characters. Val turns a non-digit into 0, and any unmatched code leaves the labels
         ' unchanged.
         If RX_Buf(1) = "D" Then
             If RX_Buf(2) = "P" Then
-                buf_P = RX_Buf(3)
-                Select Case buf_P
+                Select Case RX_Buf(3)
                     Case "0"
                         Label_DIP_SW.Text = "X0"
                         GroupBox_IN.Text = "INPUT 【風力発電として動作します】"
@@ -249,8 +243,7 @@ Partial Public Class Moniter
         '設定LED
 
         If RX_Buf(1) = "S" Then
-            buf_S = RX_Buf(2)
-            Select Case buf_S
+            Select Case RX_Buf(2)
                 Case "W"
                     Label_SET_W.Text = RX_Buf(3) & RX_Buf(4) & RX_Buf(5)
                 Case "V"
@@ -260,32 +253,28 @@ Partial Public Class Moniter
 
         '出力LED
         If RX_Buf(1) = "O" Then
-            buf_O = RX_Buf(2)
-
-            Select Case buf_O
+            Select Case RX_Buf(2)
                 Case "I"
                     Label_OUT_I.Text = RX_Buf(3) & RX_Buf(4) & "." & RX_Buf(5)
                 Case "V"
                     Label_OUT_V.Text = RX_Buf(3) & RX_Buf(4) & "." & RX_Buf(5)
                     ' GB501 sends three digits for output voltage in tenths. "1","2","5" gives
                     ' 125, then 12.5, matching the label text "12.5".
-                    Y2_Data = CSng(Val(RX_Buf(3)) * 100 + Val(RX_Buf(4)) * 10 + Val(RX_Buf(5)))
+                    Y2_Data = Val(RX_Buf(3)) * 100 + Val(RX_Buf(4)) * 10 + Val(RX_Buf(5))
                     Y2_Data = Y2_Data / 10.0
                 Case "W"
                     Label_OUT_W.Text = RX_Buf(3) & RX_Buf(4) & RX_Buf(5)
 
-                    Y3_Data = CSng(Val(RX_Buf(3)) * 100 + Val(RX_Buf(4)) * 10 + Val(RX_Buf(5)))
+                    Y3_Data = Val(RX_Buf(3)) * 100 + Val(RX_Buf(4)) * 10 + Val(RX_Buf(5))
             End Select
         End If
 
 
         If RX_Buf(1) = "G" Then
-            buf_G = RX_Buf(2)
-
-            Select Case buf_G
+            Select Case RX_Buf(2)
                 Case "V"
                     Label_IN_V.Text = RX_Buf(3) & RX_Buf(4) & RX_Buf(5)
-                    Y1_Data = CSng(Val(RX_Buf(3)) * 100 + Val(RX_Buf(4)) * 10 + Val(RX_Buf(5)))
+                    Y1_Data = Val(RX_Buf(3)) * 100 + Val(RX_Buf(4)) * 10 + Val(RX_Buf(5))
                 Case "W"
                     Label_OBJ_W.Text = RX_Buf(3) & RX_Buf(4) & RX_Buf(5)
                 Case "R"
@@ -297,15 +286,9 @@ Partial Public Class Moniter
 
 
     Private Sub Read_View_GB302()
-        Dim buf_P As String
-        Dim buf_S As String
-        Dim buf_O As String
-        Dim buf_G As String
-
         If RX_Buf(1) = "D" Then
             If RX_Buf(2) = "P" Then
-                buf_P = RX_Buf(3)
-                Select Case buf_P
+                Select Case RX_Buf(3)
                     ' The two-bit text shows the code in binary. Odd codes select hydro and even
                     ' codes select wind.
                     Case "0"
@@ -326,8 +309,7 @@ Partial Public Class Moniter
         '設定LED
 
         If RX_Buf(1) = "S" Then
-            buf_S = RX_Buf(2)
-            Select Case buf_S
+            Select Case RX_Buf(2)
                 Case "W"
                     Label_SET_W.Text = RX_Buf(3) + RX_Buf(4) + RX_Buf(5) + RX_Buf(6)
                 Case "V"
@@ -337,9 +319,7 @@ Partial Public Class Moniter
 
         '出力LED
         If RX_Buf(1) = "O" Then
-            buf_O = RX_Buf(2)
-
-            Select Case buf_O
+            Select Case RX_Buf(2)
                 Case "I"
                     Label_IN_I.Text = RX_Buf(3) & RX_Buf(4) & RX_Buf(5) & "." & RX_Buf(6)
 
@@ -347,23 +327,21 @@ Partial Public Class Moniter
                     Label_OUT_V.Text = RX_Buf(3) + RX_Buf(4) + RX_Buf(5) + RX_Buf(6)
                     ' GB302 sends four digits and the plotted voltage is kept as whole units.
                     ' Unlike GB102 it is not divided by 10.
-                    Y2_Data = CSng(Val(RX_Buf(3)) * 1000 + Val(RX_Buf(4)) * 100 + Val(RX_Buf(5)) * 10 + Val(RX_Buf(6)))
+                    Y2_Data = Val(RX_Buf(3)) * 1000 + Val(RX_Buf(4)) * 100 + Val(RX_Buf(5)) * 10 + Val(RX_Buf(6))
                 Case "W"
                     Label_IN_W.Text = RX_Buf(3) & RX_Buf(4) & RX_Buf(5) & RX_Buf(6)
 
-                    Y3_Data = CSng(Val(RX_Buf(3)) * 1000 + Val(RX_Buf(4)) * 100 + Val(RX_Buf(5)) * 10 + Val(RX_Buf(6)))
+                    Y3_Data = Val(RX_Buf(3)) * 1000 + Val(RX_Buf(4)) * 100 + Val(RX_Buf(5)) * 10 + Val(RX_Buf(6))
             End Select
         End If
 
 
         If RX_Buf(1) = "G" Then
-            buf_G = RX_Buf(2)
-
-            Select Case buf_G
+            Select Case RX_Buf(2)
                 Case "V"
 
                     Label_IN_V.Text = RX_Buf(3) + RX_Buf(4) + RX_Buf(5) + RX_Buf(6)
-                    Y1_Data = CSng(Val(RX_Buf(3)) * 1000 + Val(RX_Buf(4)) * 100 + Val(RX_Buf(5)) * 10 + Val(RX_Buf(6)))
+                    Y1_Data = Val(RX_Buf(3)) * 1000 + Val(RX_Buf(4)) * 100 + Val(RX_Buf(5)) * 10 + Val(RX_Buf(6))
                 Case "R"
                     Label_RPM.Text = RX_Buf(3) + RX_Buf(4) + RX_Buf(5)
                 Case "W"
@@ -376,15 +354,9 @@ Partial Public Class Moniter
 
     Private Sub Read_View_GB102()
 
-        Dim buf_P As String
-        Dim buf_S As String
-        Dim buf_O As String
-        Dim buf_G As String
-
         If RX_Buf(1) = "D" Then
             If RX_Buf(2) = "P" Then
-                buf_P = RX_Buf(3)
-                Select Case buf_P
+                Select Case RX_Buf(3)
                     Case "0"
                         Label_DIP_SW.Text = "00"
                         GroupBox_IN.Text = "INPUT 【風力発電として動作します】"
@@ -403,8 +375,7 @@ Partial Public Class Moniter
         '設定LED
 
         If RX_Buf(1) = "S" Then
-            buf_S = RX_Buf(2)
-            Select Case buf_S
+            Select Case RX_Buf(2)
                 Case "W"
                     Label_SET_W.Text = RX_Buf(3) + RX_Buf(4) + RX_Buf(5) + RX_Buf(6)
                 Case "V"
@@ -415,9 +386,7 @@ Partial Public Class Moniter
 
         '出力LED
         If RX_Buf(1) = "O" Then
-            buf_O = RX_Buf(2)
-
-            Select Case buf_O
+            Select Case RX_Buf(2)
                 Case "I"
                     Label_IN_I.Text = RX_Buf(3) & RX_Buf(4) & RX_Buf(5) & "." & RX_Buf(6)
 
@@ -425,24 +394,22 @@ Partial Public Class Moniter
                     Label_OUT_V.Text = RX_Buf(3) & RX_Buf(4) & RX_Buf(5) & "." & RX_Buf(6)
                     ' GB102 sends four digits in tenths. "0","1","2","5" gives 125, then 12.5,
                     ' matching the label "012.5".
-                    Y2_Data = CSng(Val(RX_Buf(3)) * 1000 + Val(RX_Buf(4)) * 100 + Val(RX_Buf(5)) * 10 + Val(RX_Buf(6)))
+                    Y2_Data = Val(RX_Buf(3)) * 1000 + Val(RX_Buf(4)) * 100 + Val(RX_Buf(5)) * 10 + Val(RX_Buf(6))
                     Y2_Data = Y2_Data / 10.0
                 Case "W"
                     Label_IN_W.Text = RX_Buf(3) & RX_Buf(4) & RX_Buf(5) & RX_Buf(6)
 
-                    Y3_Data = CSng(Val(RX_Buf(3)) * 1000 + Val(RX_Buf(4)) * 100 + Val(RX_Buf(5)) * 10 + Val(RX_Buf(6)))
+                    Y3_Data = Val(RX_Buf(3)) * 1000 + Val(RX_Buf(4)) * 100 + Val(RX_Buf(5)) * 10 + Val(RX_Buf(6))
             End Select
         End If
 
 
         If RX_Buf(1) = "G" Then
-            buf_G = RX_Buf(2)
-
-            Select Case buf_G
+            Select Case RX_Buf(2)
                 Case "V"
 
                     Label_IN_V.Text = RX_Buf(3) + RX_Buf(4) + RX_Buf(5) + RX_Buf(6)
-                    Y1_Data = CSng(Val(RX_Buf(3)) * 1000 + Val(RX_Buf(4)) * 100 + Val(RX_Buf(5)) * 10 + Val(RX_Buf(6)))
+                    Y1_Data = Val(RX_Buf(3)) * 1000 + Val(RX_Buf(4)) * 100 + Val(RX_Buf(5)) * 10 + Val(RX_Buf(6))
                 Case "R"
                     Label_RPM.Text = RX_Buf(3) + RX_Buf(4) + RX_Buf(5)
                 Case "W"
@@ -464,12 +431,12 @@ Partial Public Class Moniter
         ' The left-axis X value differs from the 100 set at load.
         Renge_X(0) = 60 '縦軸（０は左、１は右　方式）
         Renge_X(1) = 600 '縦軸（０は左、１は右　方式）
-        Renge_Y1(0) = CInt(Val(txt_Y10.Text))
-        Renge_Y1(1) = CInt(Val(txt_Y11.Text))
-        Renge_Y2(0) = CInt(Val(txt_Y20.Text))
-        Renge_Y2(1) = CInt(Val(txt_Y21.Text))
-        Renge_Y3(0) = CInt(Val(txt_Y30.Text))
-        Renge_Y3(1) = CInt(Val(txt_Y31.Text))
+        Renge_Y1(0) = Val(txt_Y10.Text)
+        Renge_Y1(1) = Val(txt_Y11.Text)
+        Renge_Y2(0) = Val(txt_Y20.Text)
+        Renge_Y2(1) = Val(txt_Y21.Text)
+        Renge_Y3(0) = Val(txt_Y30.Text)
+        Renge_Y3(1) = Val(txt_Y31.Text)
         GroupBox_RENZI.Visible = False
 
         UDP_WRITE()
@@ -513,20 +480,20 @@ Partial Public Class Moniter
             ' Each segment joins the previous sample's X to this one's. Renge_X(1) samples span the
             ' width minus 20 px: at width 820 and Renge_X(1) 600, sample 300 sits at
             ' 800*300/600 = 400.
-            Pos_X1 = CInt((pic_VIEW.Width - 20) * (Pos_DOT - 1) / (Renge_X(1)))
-            Pos_X2 = CInt((pic_VIEW.Width - 20) * (Pos_DOT) / (Renge_X(1)))
+            Pos_X1 = (pic_VIEW.Width - 20) * (Pos_DOT - 1) / (Renge_X(1))
+            Pos_X2 = (pic_VIEW.Width - 20) * (Pos_DOT) / (Renge_X(1))
 
             ' X軸は変えず、左シフト
-            Pos_Y1 = CInt(VIEW_H - (VIEW_H * (Y1(Pos_DOT - 1)) / Renge_Y1(1)))
-            Pos_Y2 = CInt(VIEW_H - (VIEW_H * (Y1(Pos_DOT)) / Renge_Y1(1)))
+            Pos_Y1 = VIEW_H - (VIEW_H * (Y1(Pos_DOT - 1)) / Renge_Y1(1))
+            Pos_Y2 = VIEW_H - (VIEW_H * (Y1(Pos_DOT)) / Renge_Y1(1))
             e.Graphics.DrawLine(Pens.Aqua, Pos_X1, Pos_Y1, Pos_X2, Pos_Y2)
 
-            Pos_Y1 = CInt(VIEW_H - (VIEW_H * (Y2(Pos_DOT - 1)) / Renge_Y2(1)))
-            Pos_Y2 = CInt(VIEW_H - (VIEW_H * (Y2(Pos_DOT)) / Renge_Y2(1)))
+            Pos_Y1 = VIEW_H - (VIEW_H * (Y2(Pos_DOT - 1)) / Renge_Y2(1))
+            Pos_Y2 = VIEW_H - (VIEW_H * (Y2(Pos_DOT)) / Renge_Y2(1))
             e.Graphics.DrawLine(Pens.Red, Pos_X1, Pos_Y1, Pos_X2, Pos_Y2)
 
-            Pos_Y1 = CInt(VIEW_H - (VIEW_H * (Y3(Pos_DOT - 1)) / Renge_Y3(1)))
-            Pos_Y2 = CInt(VIEW_H - (VIEW_H * (Y3(Pos_DOT)) / Renge_Y3(1)))
+            Pos_Y1 = VIEW_H - (VIEW_H * (Y3(Pos_DOT - 1)) / Renge_Y3(1))
+            Pos_Y2 = VIEW_H - (VIEW_H * (Y3(Pos_DOT)) / Renge_Y3(1))
             e.Graphics.DrawLine(Pens.White, Pos_X1, Pos_Y1, Pos_X2, Pos_Y2)
 
 

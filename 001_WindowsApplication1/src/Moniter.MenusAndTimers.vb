@@ -199,7 +199,6 @@ Partial Public Class Moniter
 
     End Sub
     Private Sub 保存ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保存ToolStripMenuItem4.Click
-        Dim Now_DATE As DateTime = DateTime.Now
         Dim S_DATE As String = Now.ToString("yyyyMMddHHmmss")
         Dim saveDialog As New SaveFileDialog()
         Dim StrMsg As String
@@ -225,14 +224,14 @@ Partial Public Class Moniter
             Write(1, "Y1")
             Write(1, "Y2")
             WriteLine(1, "Y3")
-            StrMsg = CStr(Renge_X(0))
+            StrMsg = Renge_X(0)
             Write(1, StrMsg)
 
             Write(1, txt_Y10.Text)
             Write(1, txt_Y20.Text)
             WriteLine(1, txt_Y30.Text)
 
-            StrMsg = CStr(Renge_X(1))
+            StrMsg = Renge_X(1)
             Write(1, StrMsg)
             Write(1, txt_Y11.Text)
             Write(1, txt_Y21.Text)
@@ -392,7 +391,7 @@ Partial Public Class Moniter
             X_Pos = 0
         End If
 
-        X0 = CStr(H) & ":" & CStr(M) & ":" & CStr(SS)
+        X0 = H & ":" & M & ":" & SS
         ' Time labels to the right of the newest sample are cleared so pic_X draws no stale times
         ' after a wrap.
         For I = X_Pos + 1 To Renge_X(1) + 1

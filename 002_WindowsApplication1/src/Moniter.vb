@@ -68,7 +68,6 @@ Public Class Moniter
 
     Private Sub form_GB500W_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim I As Integer
         Dim RENZ_buf As String = "*"
 
 
@@ -787,8 +786,6 @@ Public Class Moniter
         Dim y As String
         Dim I As Integer
 
-        Dim dtNow As DateTime = DateTime.Now
-
         Dim FILE_T As String
 
 
@@ -877,8 +874,6 @@ Public Class Moniter
         ' Writes the averaged buffers to a new file every 600 averaged samples.
         Dim I As Integer
         Dim y As String
-
-        Dim dtNow As DateTime = DateTime.Now
 
         Dim FILE_T As String
 
