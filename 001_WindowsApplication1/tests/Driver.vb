@@ -120,14 +120,14 @@ Public Module Driver
         Dim folder = Path.Combine(AppFolder, "DATA")
         Directory.CreateDirectory(folder)
         Dim before = Directory.GetFiles(folder, "L*.csv").Length
-        XL_Pos = 599 : XL_Counter = 9
+        XL_Pos = 599 : XL_Counter = XL_Value - 1
         Raise(form, "Timer1_Tick")
         Assert.Equal(0, XL_Pos)
         Assert.Equal(before, Directory.GetFiles(folder, "L*.csv").Length)
 
         form.自動保存ToolStripMenuItem.PerformClick()
         Assert.Equal("【自動保存動作中】　", VIEW_AUTO)
-        XL_Pos = 599 : XL_Counter = 9
+        XL_Pos = 599 : XL_Counter = XL_Value - 1
         Raise(form, "Timer1_Tick")
         Dim files = Directory.GetFiles(folder, "L*.csv")
         Assert.Equal(before + 1, files.Length)

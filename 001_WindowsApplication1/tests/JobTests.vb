@@ -39,7 +39,7 @@ Public Class JobTests
             XL_Pos = 0 : Y1Lx = 0
             For Each value In {100.0F, 200.0F}
                 Y1_Data = value
-                For t = 1 To 10
+                For t = 1 To XL_Value
                     Raise(form, "Timer1_Tick")
                 Next
             Next
